@@ -154,6 +154,7 @@ Public Class ScreenTests
                 Tap(guide.Controls.Find(close, True)(0))
                 Assert.True(guide.IsDisposed)
             End Using
+            Application.DoEvents() ' takes the quit message that Exit posts, which would end the next message box at once
         Next
     End Sub
 End Class
