@@ -5,7 +5,7 @@ Public Class MKvsDCU_MobileGuide
     Private versionReader As System.IO.StreamReader
     Private ActiveScreen As String = "Home"
     Private myPicturebox As PictureBox
-    Private onlineVersion As String
+    Private onlineVersion As Integer
 
     Dim Baraka As String() = New String() _
     {"Baraka", "Stab Slam (close)", "Back", "Forward", "Down", "Forward", "X", "", "", "Chest Stab (close)", "Forward", "Forward", "Down", "Down", "A", "", ""}
@@ -365,7 +365,7 @@ Public Class MKvsDCU_MobileGuide
             getOnlineVersionInfo()
             Cursor.Current = Cursors.Default
 
-            Dim currentVersion As String = Convert.ToInt32(System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString().Replace(".", "")).ToString
+            Dim currentVersion As Integer = Convert.ToInt32(System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString().Replace(".", ""))
 
             If onlineVersion > currentVersion Then
                 Dim result As DialogResult = MessageBox.Show("A new version of Kombat Fatalities is available online. Would you like to update?", "Would you like to update?", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)

@@ -61,8 +61,10 @@ Public Class VersionCheckTests
     End Sub
 
     <Fact>
-    Public Sub SameVersionOnlineSaysLatest()
+    Public Sub SameOrOlderVersionOnlineSaysLatest()
         Assert.Equal("You have the latest version of Kombat Fatalities.", CheckAgainst(serverPort, running.ToString()))
+        ' 900 is below 1000, though "900" sorts after "1000" as text
+        Assert.Equal("You have the latest version of Kombat Fatalities.", CheckAgainst(serverPort, "0.9.0.0"))
     End Sub
 
     <Fact>
