@@ -137,49 +137,49 @@ Public Class MKvsDCU_MobileGuide
         End If
     End Sub
 
-    Private Sub PrepareCharacterMenu(ByVal character() As Object, ByVal characterImage As System.Drawing.Image)
+    Private Sub PrepareCharacterMenu(ByVal character() As String, ByVal characterImage As System.Drawing.Image)
         For i As Integer = 0 To character.Length - 1 Step 1
             If i = 0 Then
-                Label_Character_Name.Text = CType(character(i), String)
+                Label_Character_Name.Text = character(i)
             ElseIf i = 1 Then
-                Label_Fatality1.Text = CType(character(i) & ":", String)
+                Label_Fatality1.Text = character(i) & ":"
             ElseIf i = 2 Then
-                PictureBox_Fatality1_1.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_1.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 3 Then
-                PictureBox_Fatality1_2.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_2.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 4 Then
-                PictureBox_Fatality1_3.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_3.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 5 Then
-                PictureBox_Fatality1_4.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_4.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 6 Then
-                PictureBox_Fatality1_5.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_5.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 7 Then
-                PictureBox_Fatality1_6.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_6.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 8 Then
-                PictureBox_Fatality1_7.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality1_7.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 9 Then
-                Label_Fatality2.Text = CType(character(i) & ":", String)
+                Label_Fatality2.Text = character(i) & ":"
             ElseIf i = 10 Then
-                PictureBox_Fatality2_1.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_1.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 11 Then
-                PictureBox_Fatality2_2.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_2.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 12 Then
-                PictureBox_Fatality2_3.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_3.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 13 Then
-                PictureBox_Fatality2_4.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_4.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 14 Then
-                PictureBox_Fatality2_5.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_5.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 15 Then
-                PictureBox_Fatality2_6.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_6.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             ElseIf i = 16 Then
-                PictureBox_Fatality2_7.Image = ImageList_Move.Images(CInt(GetMoveImage(CType(character(i), String))))
+                PictureBox_Fatality2_7.Image = ImageList_Move.Images(GetMoveImage(character(i)))
             End If
         Next
 
         PictureBox_Character_Photo.Image = characterImage
     End Sub
 
-    Private Function GetMoveImage(ByVal move As String)
+    Private Function GetMoveImage(ByVal move As String) As Integer
         If move = "A" Then
             Return 0
         ElseIf move = "B" Then
