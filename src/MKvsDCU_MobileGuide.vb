@@ -138,7 +138,7 @@ Public Class MKvsDCU_MobileGuide
     End Sub
 
     Private Sub PrepareCharacterMenu(ByVal character() As String, ByVal characterImage As System.Drawing.Image)
-        For i As Integer = 0 To character.Length - 1 Step 1
+        For i As Integer = 0 To character.Length - 1
             If i = 0 Then
                 Label_Character_Name.Text = character(i)
             ElseIf i = 1 Then
@@ -209,7 +209,7 @@ Public Class MKvsDCU_MobileGuide
             response = request.GetResponse()
             versionReader = New StreamReader(response.GetResponseStream)
 
-            onlineVersion = Convert.ToInt32(versionReader.ReadLine().ToString.Replace(".", ""))
+            onlineVersion = Convert.ToInt32(versionReader.ReadLine().Replace(".", ""))
         Catch ex As Exception
             Throw New Exception("There was a problem connecting to the server, please make sure you are connected to the internet and try again.")
         Finally
